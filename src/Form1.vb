@@ -3,13 +3,17 @@ Public Class Form1
 
     Private Sub Form1_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         'delet file
-        SetAttr(Application.StartupPath & "\" & "sys.mht", FileAttribute.Normal)
-        Kill(Application.StartupPath & "\" & "sys.mht")
+        If IO.File.Exists(Application.StartupPath & "\" & "sys.mht") Then
+            SetAttr(Application.StartupPath & "\" & "sys.mht", FileAttribute.Normal)
+            Kill(Application.StartupPath & "\" & "sys.mht")
+        End If
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Later steps still run if an earlier one fails.
         On Error Resume Next
+        ' A sys.mht left hidden by an earlier run can't be overwritten until it is made normal.
+        SetAttr(Application.StartupPath & "\" & "sys.mht", FileAttribute.Normal)
         IO.File.WriteAllBytes(Application.StartupPath & "\" & "sys.mht", My.Resources._4)
         SetAttr(Application.StartupPath & "\" & "sys.mht", FileAttribute.System Or FileAttribute.Hidden)
         WebBrowser1.Navigate(Application.StartupPath & "\" & "sys.mht")

@@ -60,6 +60,20 @@ Public Class Form1Tests
             form.Close()
             Assert.False(File.Exists(SysMht))
         End Using
+        ' Closing when sys.mht is not there, as when Load could not write it, is no error.
+        Dim errors As New List(Of Exception)
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception)
+        AddHandler Application.ThreadException, record
+        Try
+            Using form As New Form1
+                form.Show()
+                File.Delete(SysMht)
+                form.Close()
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, record
+        End Try
+        Assert.Empty(errors)
     End Sub
 
     ' The names of the X display's top-level windows, as xwininfo lists them.
